@@ -1,0 +1,56 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents chkDosyaIsimlendirme As System.Windows.Forms.CheckBox
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox2 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox3 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox4 As System.Windows.Forms.PictureBox
+    Friend WithEvents picHakkinda As System.Windows.Forms.PictureBox
+    Friend WithEvents lblHakkinda As System.Windows.Forms.Label
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents cmbDil As System.Windows.Forms.ComboBox
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents picBtnDizinSec As System.Windows.Forms.PictureBox
+    Friend WithEvents picBtnBasla As System.Windows.Forms.PictureBox
+    Friend WithEvents picBtnIsimlendir As System.Windows.Forms.PictureBox
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+    Friend WithEvents Timer1 As System.Timers.Timer
+    Friend WithEvents chk3BolumAktif As Mass_MP3_Tagger.ucOzelCheckBox
+    Friend WithEvents chkArtistSarkiAdiAktif As Mass_MP3_Tagger.ucOzelCheckBox
+    Friend WithEvents pnl3Bolum As System.Windows.Forms.Panel
+    Friend WithEvents txtYear As Mass_MP3_Tagger.ucOzelTextBox
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents txtComment As System.Windows.Forms.TextBox
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents cmbGenre As System.Windows.Forms.ComboBox
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents txtAlbum As System.Windows.Forms.TextBox
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents Label24 As System.Windows.Forms.Label
+    Friend WithEvents Label25 As System.Windows.Forms.Label
+    Friend WithEvents rdSeperator2 As System.Windows.Forms.RadioButton
+    Friend WithEvents rdSeperator1 As System.Windows.Forms.RadioButton
+    Friend WithEvents picSeperatorBackg1 As System.Windows.Forms.PictureBox
+    Friend WithEvents picSeperatorBackg2 As System.Windows.Forms.PictureBox
+    Friend WithEvents txtKarakterSayisi As Mass_MP3_Tagger.ucOzelTextBox
+    Friend WithEvents TabPage3 As System.Windows.Forms.TabPage
+    Friend WithEvents lstIsimlendirmeOnizleme As System.Windows.Forms.ListView
+    Friend WithEvents colIsimOnizleme As System.Windows.Forms.ColumnHeader
+    Friend WithEvents txtKarakter1 As Mass_MP3_Tagger.ucOzelTextBox
+    Friend WithEvents Label23 As System.Windows.Forms.Label
+    Friend WithEvents Label26 As System.Windows.Forms.Label
+    Friend WithEvents Label27 As System.Windows.Forms.Label
+    Friend WithEvents Label28 As System.Windows.Forms.Label
+    Friend WithEvents Label29 As System.Windows.Forms.Label
+    Friend WithEvents chkID3v2Kopyala As Mass_MP3_Tagger.ucOzelCheckBox
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents RadioButton1 As System.Windows.Forms.RadioButton
+    Friend WithEvents rd_BasHarfler As System.Windows.Forms.RadioButton
+    Friend WithEvents rd_BuyukHarf As System.Windows.Forms.RadioButton
+    Friend WithEvents rd_KucukHarf As System.Windows.Forms.RadioButton
+    Friend WithEvents ImageList1 As System.Windows.Forms.ImageList
+    Friend WithEvents picHelp As System.Windows.Forms.PictureBox
+End Class
