@@ -66,7 +66,7 @@ Public Class DilDestek
 
 
     <System.ComponentModel.Description("Çeviri kelimesi seç")> _
-    Default Public ReadOnly Property Cevir(ByVal Index As Short) As String
+    Default Public ReadOnly Property GetDil(ByVal Index As Short) As String
         Get
             Dim tmpStr As String
 

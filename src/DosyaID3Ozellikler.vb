@@ -12,7 +12,7 @@ Public Class DosyaID3Ozellikler
 
     Private Dosya As String
     Private BeniCagiranForm As Form1
-    Private Dil As DilDestek
+    Friend Dil As DilDestek
     ''' <summary>
     ''' One UltraID3 instance serves every read and write in this dialog. Each Read replaces what it
     ''' holds.

@@ -4,8 +4,6 @@ Imports HundredMilesSoftware.UltraID3Lib
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    Dim i As Int16
-
 #Region " BUTTON CONTROLLER CODES "
 
     ''' <summary>
