@@ -287,8 +287,6 @@ Partial Public Class Form1
                 If txtAlbum.Text <> "" Then .ID3v23Tag.Album = txtAlbum.Text
                 If txtComment.Text <> "" Then .ID3v23Tag.Comments = txtComment.Text
                 .ID3v23Tag.Genre = cmbGenre.SelectedItem
-                .ID3v23Tag.Title = Sarki
-
                 If txtYear.Text <> "" Then .ID3v23Tag.Year = txtYear.Text
                 .ID3v23Tag.WriteFlag = True
             End If

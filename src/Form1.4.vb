@@ -252,6 +252,49 @@ Tekrar:
         chkTRkarakterKaldir.Checked = False
     End Sub
     ''' <summary>
+    ''' Writes each row of the tag preview into its file. Artist and title go in only while
+    ''' chkArtistSarkiAdiAktif is checked; a file that cannot be written is reported and the rest
+    ''' go on.
+    ''' </summary>
+    Private Sub picBtnBasla_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles picBtnBasla.Click
+        Dim Kontrol As Integer
+        Dim Guncellenen As Integer = 0
+        Dim Hatalar As String = ""
+        If picBtnBasla.Cursor Is Cursors.No Then Exit Sub
+        ' The preview is built again, so it follows the files and the separator now chosen.
+        TAG_OnIzle()
+        Cursor = Cursors.WaitCursor
+        ProgressBar1.Value = 0
+        ProgressBar1.Maximum = lstOnizleme.Items.Count
+        For Kontrol = 0 To lstOnizleme.Items.Count - 1
+            With lstOnizleme.Items(Kontrol)
+                Try
+                    If chkArtistSarkiAdiAktif.Checked Then
+                        MP3TAGDEGISTIR(.Tag, .SubItems(0).Text, .SubItems(1).Text)
+                    Else
+                        MP3TAGDEGISTIR(.Tag, Nothing, Nothing)
+                    End If
+                    Guncellenen += 1
+                Catch Ex As Exception
+                    Hatalar += vbCrLf & "'" & .Tag & "' : " & Ex.Message
+                End Try
+            End With
+            ProgressBar1.Value = Kontrol + 1
+            ProgressBar1.Refresh()
+        Next
+        ProgressBar1.Value = 0
+        Cursor = Cursors.Default
+        If Dil.SeciliDil = "Türkçe" Then
+            StatusBar1.Text = Guncellenen & " adet MP3 dosyasının tagı güncellendi"
+            If Hatalar <> "" Then MessageBox.Show("Şu dosyalar güncellenemedi:" & Hatalar, ProgramAdi, MessageBoxButtons.OK, MessageBoxIcon.Warning)
+            MessageBox.Show("Tag değiştirme işlemi tamamlandı...", ProgramAdi, MessageBoxButtons.OK, MessageBoxIcon.Information)
+        ElseIf Dil.SeciliDil = "English" Then
+            StatusBar1.Text = Guncellenen & " MP3 tag(s) updated"
+            If Hatalar <> "" Then MessageBox.Show("These files could not be updated:" & Hatalar, ProgramAdi, MessageBoxButtons.OK, MessageBoxIcon.Warning)
+            MessageBox.Show("Tagging process completed...", ProgramAdi, MessageBoxButtons.OK, MessageBoxIcon.Information)
+        End If
+    End Sub
+    ''' <summary>
     ''' Clears the status text after four timer ticks. The tick length is set by the timer's
     ''' Interval.
     ''' </summary>
