@@ -1,14 +1,7 @@
-Imports HundredMilesSoftware.UltraID3Lib
 Imports Mass_MP3_Tagger
 
 ''' <summary>The "Başla" button: the previewed artist and title and section 3 go into the files.</summary>
 Public Class TaglamaTests
-
-    Private Shared Function Oku(ByVal Dosya As String) As UltraID3
-        Dim Mp3 As New UltraID3
-        Mp3.Read(Dosya)
-        Return Mp3
-    End Function
 
     <Fact>
     Public Sub Basla_OnizlemedekiArtistVeSarkiAdiniVe3BolumuYazar()
@@ -24,7 +17,7 @@ Public Class TaglamaTests
 
             Assert.Equal({ProgramAdi & " | Tag değiştirme işlemi tamamlandı..."}, Mesajlar)
             Assert.Equal("2 adet MP3 dosyasının tagı güncellendi", Form.StatusBar1.Text)
-            With Oku(Dosya1)
+            With TagOku(Dosya1)
                 Assert.True(.ID3v1Tag.WriteFlag)
                 Assert.Equal("Sezen Aksu", .ID3v1Tag.Artist)
                 Assert.Equal("Gülümse", .ID3v1Tag.Title)
@@ -38,7 +31,7 @@ Public Class TaglamaTests
                 Assert.Equal("Gülümse", .ID3v23Tag.Title)
                 Assert.Equal("Pop", .ID3v23Tag.Genre)
             End With
-            Assert.Equal("Kuzu Kuzu", Oku(Dosya2).ID3v1Tag.Title)
+            Assert.Equal("Kuzu Kuzu", TagOku(Dosya2).ID3v1Tag.Title)
         Finally
             Form1Kapat(Form)
         End Try
@@ -48,21 +41,13 @@ Public Class TaglamaTests
     Public Sub Basla_ArtistSarkiAdiKapaliyken_EskileriKalir_ID3v2KapaliykenID3v2Yazilmaz()
         Dim Klasor As String = GeciciKlasor()
         Dim Dosya As String = Mp3Yaz(Klasor, "Yeni Artist - Yeni Sarki.mp3")
-        With New UltraID3
-            .Read(Dosya)
-            .ID3v1Tag.Title = "Eski Sarki"
-            .ID3v1Tag.Artist = "Eski Artist"
-            .ID3v1Tag.WriteFlag = True
-            .ID3v23Tag.Title = "Eski Sarki"
-            .ID3v23Tag.WriteFlag = True
-            .Write()
-        End With
+        TagYaz(Dosya, "Eski Sarki", "Eski Artist")
         Dim Form As Form1 = KlasorYukle(Form1Ac(), Klasor)
         Try
             Form.chkArtistSarkiAdiAktif.Checked = False
             Form.txtAlbum.Text = "Albüm"
             Diyaloglar(Sub() Tikla(Form, "picBtnBasla_Click"))
-            With Oku(Dosya)
+            With TagOku(Dosya)
                 Assert.Equal("Eski Sarki", .ID3v1Tag.Title)
                 Assert.Equal("Eski Artist", .ID3v1Tag.Artist)
                 Assert.Equal("Albüm", .ID3v1Tag.Album)
@@ -72,7 +57,7 @@ Public Class TaglamaTests
             Form.chkArtistSarkiAdiAktif.Checked = True
             Form.chkID3v2Kopyala.Checked = False
             Diyaloglar(Sub() Tikla(Form, "picBtnBasla_Click"))
-            With Oku(Dosya)
+            With TagOku(Dosya)
                 Assert.Equal("Yeni Sarki", .ID3v1Tag.Title)
                 Assert.Equal("Eski Sarki", .ID3v23Tag.Title)
             End With
@@ -100,7 +85,7 @@ Public Class TaglamaTests
             Assert.Contains("Bozuk - Dosya.mp3", Mesajlar(0))
             Assert.DoesNotContain("Saglam", Mesajlar(0))
             Assert.Equal("1 adet MP3 dosyasının tagı güncellendi", Form.StatusBar1.Text)
-            Assert.Equal("Saglam", Oku(Saglam).ID3v1Tag.Artist)
+            Assert.Equal("Saglam", TagOku(Saglam).ID3v1Tag.Artist)
         Finally
             Form1Kapat(Form)
         End Try

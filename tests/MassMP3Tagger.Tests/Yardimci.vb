@@ -35,6 +35,23 @@ Friend Module Yardimci
         Return Yol
     End Function
 
+    ''' <summary>Gives a file an ID3v1 and an ID3v2 tag with this title and artist.</summary>
+    Friend Sub TagYaz(ByVal Dosya As String, ByVal Baslik As String, ByVal Artist As String)
+        Dim Mp3 As HundredMilesSoftware.UltraID3Lib.UltraID3 = TagOku(Dosya)
+        For Each Tag As HundredMilesSoftware.UltraID3Lib.ID3Tag In {Mp3.ID3v1Tag, Mp3.ID3v23Tag}
+            Tag.Title = Baslik
+            Tag.Artist = Artist
+            Tag.WriteFlag = True
+        Next
+        Mp3.Write()
+    End Sub
+
+    Friend Function TagOku(ByVal Dosya As String) As HundredMilesSoftware.UltraID3Lib.UltraID3
+        Dim Mp3 As New HundredMilesSoftware.UltraID3Lib.UltraID3
+        Mp3.Read(Dosya)
+        Return Mp3
+    End Function
+
     ''' <summary>Form1 created and shown as the program starts it.</summary>
     Friend Function Form1Ac() As Form1
         Dim Form As New Form1

@@ -1,0 +1,153 @@
+Imports Mass_MP3_Tagger
+
+''' <summary>The tag editor (DosyaID3Ozellikler) and its file-information window.</summary>
+Public Class TagEditoruTests
+
+    ''' <summary>The editor on a listed file, opened as lstDosyalar_MouseUp opens it, but not modal.</summary>
+    Private Shared Function EditorAc(ByVal Form As Form1, ByVal Ad As String) As DosyaID3Ozellikler
+        Dim Editor As New DosyaID3Ozellikler(Form.FBD.SelectedPath & "\" & Ad, Form)
+        Editor.Show()
+        Application.DoEvents()
+        Return Editor
+    End Function
+
+    <Fact>
+    Public Sub SagTiklama_EditoruAcar_IkiTagDolar()
+        Dim Klasor As String = GeciciKlasor()
+        TagYaz(Mp3Yaz(Klasor, "a.mp3"), "Baslik", "Artist")
+        Dim Form As Form1 = KlasorYukle(Form1Ac(), Klasor)
+        Try
+            Form.lstDosyalar.Items(0).Selected = True
+            Dim Degerler As String = ""
+            Dim Mesajlar As List(Of String) = Diyaloglar(
+                Sub() Cagir(Form, "lstDosyalar_MouseUp", Form.lstDosyalar, New MouseEventArgs(MouseButtons.Right, 1, 0, 0, 0)),
+                Sub(Pencere)
+                    Dim Editor As DosyaID3Ozellikler = CType(Pencere, DosyaID3Ozellikler)
+                    Degerler = String.Join("|", Form.DosyaOzellikleriAcikMi, Editor.txtTag1Title.Text, Editor.txtTag1Artist.Text,
+                        Editor.txtTag2Title.Text, Editor.txtTag2Artist.Text, Editor.chkID3v1Tag.Checked, Editor.chkID3v2Tag.Checked,
+                        Editor.chkID3v1Tag.Font.Bold, Editor.chkSecili.Enabled)
+                    Editor.btnKapat.PerformClick()
+                End Sub)
+            Assert.Equal({"ID3 Tag Editor | "}, Mesajlar)
+            ' One selected file: the selected-files option is off.
+            Assert.Equal("True|Baslik|Artist|Baslik|Artist|True|True|True|False", Degerler)
+            Assert.False(Form.DosyaOzellikleriAcikMi)
+        Finally
+            Form1Kapat(Form)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Guncelle_KapatilanAlanDosyadakiDegeriKorur_ID3v2KapaliysaID3v2Silinir()
+        Dim Klasor As String = GeciciKlasor()
+        Dim Dosya As String = Mp3Yaz(Klasor, "a.mp3")
+        TagYaz(Dosya, "Baslik", "Artist")
+        Dim Form As Form1 = KlasorYukle(Form1Ac(), Klasor)
+        Try
+            Form.lstDosyalar.Items(0).Selected = True
+            Dim Editor As DosyaID3Ozellikler = EditorAc(Form, "a.mp3")
+            ' A click on the picture beside a field switches that field off.
+            Cagir(Editor, "PictureEnableDisable", Editor.picTitle1, Nothing)
+            Assert.False(Editor.txtTag1Title.Enabled)
+            Editor.txtTag1Title.Text = "Yazilmamali"
+            Editor.txtTag1Artist.Text = "Yeni Artist"
+            Editor.chkID3v2Tag.Checked = False
+            Tikla(Editor, "btnGuncelle_Click")
+
+            With TagOku(Dosya)
+                Assert.Equal("Baslik", .ID3v1Tag.Title)
+                Assert.Equal("Yeni Artist", .ID3v1Tag.Artist)
+                Assert.Equal("CreatedBy:Mass Mp3 Tagger", .ID3v1Tag.Comments)
+                Assert.False(.ID3v23Tag.WriteFlag)
+            End With
+            Assert.Equal("1  Adet  Mp3  Tag  Güncellendi", Form.StatusBar1.Text)
+        Finally
+            Form1Kapat(Form)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub TagKopyalama_V1denV2ye_V2denV1e()
+        Dim Klasor As String = GeciciKlasor()
+        Mp3Yaz(Klasor, "a.mp3")
+        Dim Form As Form1 = KlasorYukle(Form1Ac(), Klasor)
+        Try
+            Dim Editor As DosyaID3Ozellikler = EditorAc(Form, "a.mp3")
+            Editor.txtTag1Title.Text = "Bir"
+            Editor.txtTag1Artist.Text = "Iki"
+            Editor.cmbTag1Genre.SelectedItem = "Rock"
+            Tikla(Editor, "btnCopyTag2_Click")
+            Assert.Equal({"Bir", "Iki", "Rock"}, {Editor.txtTag2Title.Text, Editor.txtTag2Artist.Text, Editor.cmbTag2Genre.Text})
+
+            Editor.txtTag2Year.Text = "1999"
+            Editor.cmbTag2Genre.SelectedItem = "Jazz"
+            Tikla(Editor, "btnCopyTag1_Click")
+            Assert.Equal({"1999", "Jazz"}, {Editor.txtTag1Year.Text, CStr(Editor.cmbTag1Genre.SelectedItem)})
+            Editor.Close()
+        Finally
+            Form1Kapat(Form)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Guncelle_BuDosya_SeciliDosyalar_TumListe()
+        Dim Klasor As String = GeciciKlasor()
+        For Each Ad As String In {"a.mp3", "b.mp3", "c.mp3"}
+            Mp3Yaz(Klasor, Ad)
+        Next
+        Dim Form As Form1 = KlasorYukle(Form1Ac(), Klasor)
+        ' The files in the list's order.
+        Dim Dosyalar() As String = Form.lstDosyalar.Items.Cast(Of ListViewItem).Select(Function(I) Path.Combine(Klasor, I.Text)).ToArray
+        Dim Artistler As Func(Of String) = Function() String.Join(",", Dosyalar.Select(Function(D) TagOku(D).ID3v1Tag.Artist))
+        Try
+            Form.lstDosyalar.Items(0).Selected = True
+            Form.lstDosyalar.Items(1).Selected = True
+            Dim Guncelle As Action(Of String, Func(Of DosyaID3Ozellikler, RadioButton)) =
+                Sub(Artist, Secenek)
+                    Dim Editor As DosyaID3Ozellikler = EditorAc(Form, Form.lstDosyalar.Items(0).Text)
+                    Secenek(Editor).Checked = True
+                    ' The files have no tag yet, so the ID3v1 box starts unchecked.
+                    Editor.chkID3v1Tag.Checked = True
+                    Editor.txtTag1Artist.Text = Artist
+                    Tikla(Editor, "btnGuncelle_Click")
+                End Sub
+
+            Guncelle("Bir", Function(E) E.chkSadeceBuDosya)
+            Assert.Equal("Bir,,", Artistler())
+            ' Two selected files preselect the selected-files option.
+            Guncelle("Iki", Function(E) E.chkSecili)
+            Assert.Equal("Iki,Iki,", Artistler())
+            Guncelle("Uc", Function(E) E.chkTumListe)
+            Assert.Equal("Uc,Uc,Uc", Artistler())
+            Assert.Equal("3  Adet  Mp3  Tag  Güncellendi", Form.StatusBar1.Text)
+        Finally
+            Form1Kapat(Form)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub DosyaBilgisi_DosyaninAdiniVeBoyutunuGosterir()
+        Dim Klasor As String = GeciciKlasor()
+        Dim Dosya As String = Mp3Yaz(Klasor, "a.mp3")
+        Dim Form As Form1 = KlasorYukle(Form1Ac(), Klasor)
+        Try
+            Dim Editor As DosyaID3Ozellikler = EditorAc(Form, "a.mp3")
+            Dim Satirlar As New List(Of String)
+            Dim Mesajlar As List(Of String) = Diyaloglar(
+                Sub() Tikla(Editor, "btnDosyaBilgisi_Click"),
+                Sub(Pencere)
+                    For Each Satir As ListViewItem In CType(Pencere, frmDosyaBilgisi).lstBilgi.Items
+                        Satirlar.Add(Satir.Text & "=" & Satir.SubItems(1).Text)
+                    Next
+                    CType(Pencere, frmDosyaBilgisi).btnKapat.PerformClick()
+                End Sub)
+            Assert.Equal({"Dosya Bilgisi | "}, Mesajlar)
+            Assert.Equal("Dosya Adı=a.mp3", Satirlar(0))
+            Assert.Equal("Boyut=" & New FileInfo(Dosya).Length & " byte", Satirlar(2))
+            Editor.Close()
+        Finally
+            Form1Kapat(Form)
+        End Try
+    End Sub
+
+End Class
