@@ -884,6 +884,7 @@ Partial Public Class Form1
         '
         'RadioButton1
         '
+        Me.RadioButton1.Checked = True
         Me.RadioButton1.Cursor = System.Windows.Forms.Cursors.Hand
         Me.RadioButton1.ImeMode = System.Windows.Forms.ImeMode.NoControl
         Me.RadioButton1.Location = New System.Drawing.Point(2, 4)

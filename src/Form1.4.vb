@@ -8,7 +8,7 @@ Partial Public Class Form1
     ''' Rebuilds the rename preview whenever any rename control changes, but only while the third
     ''' tab is shown. Nothing in lstDosyalar is renamed here.
     ''' </summary>
-    Private Sub txtPrefix_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtPrefix.TextChanged, txtSuffix.TextChanged, txtEskiKarakter.TextChanged, txtYeniKarakter.TextChanged, chkTRkarakterKaldir.CheckedChanged
+    Private Sub txtPrefix_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtPrefix.TextChanged, txtSuffix.TextChanged, txtEskiKarakter.TextChanged, txtYeniKarakter.TextChanged, chkTRkarakterKaldir.CheckedChanged, RadioButton1.CheckedChanged, rd_BasHarfler.CheckedChanged, rd_BuyukHarf.CheckedChanged, rd_KucukHarf.CheckedChanged
         Dim FI As FileInfo
         Dim KarakterUygunMu As Boolean
         If TabControl1.SelectedIndex <> 2 Then Exit Sub
