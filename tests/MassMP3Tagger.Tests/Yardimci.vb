@@ -12,6 +12,11 @@ Friend Module Yardimci
 
     Friend Const ProgramAdi As String = "Mass Mp3 Tagger v1.0"
 
+    ''' <summary>The folder the program was built into (not the test runner's shadow copy).</summary>
+    Friend Function ProgramKlasoru() As String
+        Return Path.GetDirectoryName(New Uri(GetType(Form1).Assembly.CodeBase).LocalPath)
+    End Function
+
     ''' <summary>A new empty folder under the temp folder.</summary>
     Friend Function GeciciKlasor() As String
         Dim Klasor As String = Path.Combine(Path.GetTempPath(), "mp3tagger-" & Guid.NewGuid.ToString("N"))
