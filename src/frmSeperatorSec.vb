@@ -45,9 +45,9 @@ Public Class frmSeperatorSec
         '
         Me.btnTamam.Cursor = System.Windows.Forms.Cursors.Hand
         Me.btnTamam.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.btnTamam.Location = New System.Drawing.Point(264, 72)
+        Me.btnTamam.Location = New System.Drawing.Point(232, 72)
         Me.btnTamam.Name = "btnTamam"
-        Me.btnTamam.Size = New System.Drawing.Size(96, 28)
+        Me.btnTamam.Size = New System.Drawing.Size(112, 28)
         Me.btnTamam.TabIndex = 2
         Me.btnTamam.Text = "TAMAM / OK"
         '
@@ -56,9 +56,9 @@ Public Class frmSeperatorSec
         Me.btnVazgec.Cursor = System.Windows.Forms.Cursors.Hand
         Me.btnVazgec.DialogResult = System.Windows.Forms.DialogResult.Cancel
         Me.btnVazgec.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.btnVazgec.Location = New System.Drawing.Point(368, 72)
+        Me.btnVazgec.Location = New System.Drawing.Point(352, 72)
         Me.btnVazgec.Name = "btnVazgec"
-        Me.btnVazgec.Size = New System.Drawing.Size(96, 28)
+        Me.btnVazgec.Size = New System.Drawing.Size(112, 28)
         Me.btnVazgec.TabIndex = 3
         Me.btnVazgec.Text = "VAZGEÇ / CANCEL"
         '

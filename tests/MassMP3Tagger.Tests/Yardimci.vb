@@ -17,9 +17,16 @@ Friend Module Yardimci
         Return Path.GetDirectoryName(New Uri(GetType(Form1).Assembly.CodeBase).LocalPath)
     End Function
 
-    ''' <summary>A new empty folder under the temp folder.</summary>
+    ''' <summary>The tests' folders, emptied once per run.</summary>
+    Private ReadOnly TestKlasoru As String = Path.Combine(Path.GetTempPath(), "mp3tagger-tests")
+
+    Sub New()
+        If Directory.Exists(TestKlasoru) Then Directory.Delete(TestKlasoru, True)
+    End Sub
+
+    ''' <summary>A new empty folder for one test.</summary>
     Friend Function GeciciKlasor() As String
-        Dim Klasor As String = Path.Combine(Path.GetTempPath(), "mp3tagger-" & Guid.NewGuid.ToString("N"))
+        Dim Klasor As String = Path.Combine(TestKlasoru, Guid.NewGuid.ToString("N"))
         Directory.CreateDirectory(Klasor)
         Return Klasor
     End Function
