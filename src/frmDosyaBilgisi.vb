@@ -6,7 +6,6 @@ Public Class frmDosyaBilgisi
 
 #Region " Windows Form Designer generated code "
 
-    Private components As System.ComponentModel.IContainer
     Friend WithEvents lstBilgi As System.Windows.Forms.ListView
     Friend WithEvents colBaslik As System.Windows.Forms.ColumnHeader
     Friend WithEvents colDeger As System.Windows.Forms.ColumnHeader

@@ -6,7 +6,6 @@ Public Class frmHakkinda
 
 #Region " Windows Form Designer generated code "
 
-    Private components As System.ComponentModel.IContainer
     Friend WithEvents lblProgramAdi As System.Windows.Forms.Label
     Friend WithEvents lblFreeware As System.Windows.Forms.Label
     Friend WithEvents btnKapat As System.Windows.Forms.Button

@@ -8,7 +8,6 @@ Public Class frmSeperatorSec
 
 #Region " Windows Form Designer generated code "
 
-    Private components As System.ComponentModel.IContainer
     Friend WithEvents lblAciklama As System.Windows.Forms.Label
     Friend WithEvents txtDosyaAdi As System.Windows.Forms.TextBox
     Friend WithEvents btnTamam As System.Windows.Forms.Button
