@@ -26,9 +26,7 @@ Public Class DilTests
             Assert.Equal({ProgramAdi & " | You have not modified any of the renaming sections."},
                          Diyaloglar(Sub() Tikla(Form, "picBtnIsimlendir_Click")))
 
-            Dim Editor As New DosyaID3Ozellikler(Klasor & "\a.mp3", Form)
-            Editor.Show()
-            Application.DoEvents()
+            Dim Editor As DosyaID3Ozellikler = EditorAc(Form, "a.mp3")
             Assert.Equal({"Title", "UPDATE", "Copy to ID3v2"}, {Editor.lblTag1Title.Text, Editor.btnGuncelle.Text, Editor.btnCopyTag2.Text})
             Dim Baslik As String = ""
             Diyaloglar(Sub() Tikla(Editor, "btnDosyaBilgisi_Click"),

@@ -3,14 +3,6 @@ Imports Mass_MP3_Tagger
 ''' <summary>The tag editor (DosyaID3Ozellikler) and its file-information window.</summary>
 Public Class TagEditoruTests
 
-    ''' <summary>The editor on a listed file, opened as lstDosyalar_MouseUp opens it, but not modal.</summary>
-    Private Shared Function EditorAc(ByVal Form As Form1, ByVal Ad As String) As DosyaID3Ozellikler
-        Dim Editor As New DosyaID3Ozellikler(Form.FBD.SelectedPath & "\" & Ad, Form)
-        Editor.Show()
-        Application.DoEvents()
-        Return Editor
-    End Function
-
     <Fact>
     Public Sub SagTiklama_EditoruAcar_IkiTagDolar()
         Dim Klasor As String = GeciciKlasor()

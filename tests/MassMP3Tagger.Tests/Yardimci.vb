@@ -84,6 +84,14 @@ Friend Module Yardimci
         Return Form
     End Function
 
+    ''' <summary>The editor on a listed file, opened as lstDosyalar_MouseUp opens it, but not modal.</summary>
+    Friend Function EditorAc(ByVal Form As Form1, ByVal Ad As String) As DosyaID3Ozellikler
+        Dim Editor As New DosyaID3Ozellikler(Form.FBD.SelectedPath & "\" & Ad, Form)
+        Editor.Show()
+        Application.DoEvents()
+        Return Editor
+    End Function
+
     ''' <summary>Calls a private method of the program by name.</summary>
     Friend Function Cagir(ByVal Nesne As Object, ByVal Ad As String, ParamArray Parametreler() As Object) As Object
         Return Nesne.GetType.GetMethod(Ad, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(Nesne, Parametreler)
