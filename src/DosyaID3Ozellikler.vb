@@ -36,7 +36,7 @@ Public Class DosyaID3Ozellikler
 
     Private Sub DosyaID3Ozellikler_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' The designer texts are already Turkish, so the text swap only runs for another language.
-        If Me.BeniCagiranForm.RegistryDil = "Türkçe" Then
+        If Me.Dil.SeciliDil = "Türkçe" Then
         Else
             Me.Dil = Me.BeniCagiranForm.Dil
             Me.DilDegistir(Me.BeniCagiranForm.RegistryDil)

@@ -7,6 +7,9 @@ Public Class TagEditoruTests
     Public Sub SagTiklama_EditoruAcar_IkiTagDolar()
         Dim Klasor As String = GeciciKlasor()
         TagYaz(Mp3Yaz(Klasor, "a.mp3"), "Baslik", "Artist")
+        ' A first start: no language saved yet.
+        Dim KayitliDil As String = GetSetting(ProgramAdi, "DilAyarlari", "SecilenDil", "")
+        SaveSetting(ProgramAdi, "DilAyarlari", "SecilenDil", "")
         Dim Form As Form1 = KlasorYukle(Form1Ac(), Klasor)
         Try
             Form.lstDosyalar.Items(0).Selected = True
@@ -17,15 +20,16 @@ Public Class TagEditoruTests
                     Dim Editor As DosyaID3Ozellikler = CType(Pencere, DosyaID3Ozellikler)
                     Degerler = String.Join("|", Form.DosyaOzellikleriAcikMi, Editor.txtTag1Title.Text, Editor.txtTag1Artist.Text,
                         Editor.txtTag2Title.Text, Editor.txtTag2Artist.Text, Editor.chkID3v1Tag.Checked, Editor.chkID3v2Tag.Checked,
-                        Editor.chkID3v1Tag.Font.Bold, Editor.chkSecili.Enabled)
+                        Editor.chkID3v1Tag.Font.Bold, Editor.chkSecili.Enabled, Editor.lblTag1Title.Text, Editor.btnGuncelle.Text)
                     Editor.btnKapat.PerformClick()
                 End Sub)
             Assert.Equal({"ID3 Tag Editor | "}, Mesajlar)
             ' One selected file: the selected-files option is off.
-            Assert.Equal("True|Baslik|Artist|Baslik|Artist|True|True|True|False", Degerler)
+            Assert.Equal("True|Baslik|Artist|Baslik|Artist|True|True|True|False|Şarkı Adı|GÜNCELLE", Degerler)
             Assert.False(Form.DosyaOzellikleriAcikMi)
         Finally
             Form1Kapat(Form)
+            SaveSetting(ProgramAdi, "DilAyarlari", "SecilenDil", KayitliDil)
         End Try
     End Sub
 
