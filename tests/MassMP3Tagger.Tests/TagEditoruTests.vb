@@ -122,7 +122,7 @@ Public Class TagEditoruTests
     End Sub
 
     <Fact>
-    Public Sub DosyaBilgisi_DosyaninAdiniVeBoyutunuGosterir()
+    Public Sub DosyaBilgisi_DosyaninAdiniBoyutunuVeMpegBilgisiniGosterir()
         Dim Klasor As String = GeciciKlasor()
         Dim Dosya As String = Mp3Yaz(Klasor, "a.mp3")
         Dim Form As Form1 = KlasorYukle(Form1Ac(), Klasor)
@@ -140,6 +140,8 @@ Public Class TagEditoruTests
             Assert.Equal({"Dosya Bilgisi | "}, Mesajlar)
             Assert.Equal("Dosya Adı=a.mp3", Satirlar(0))
             Assert.Equal("Boyut=" & New FileInfo(Dosya).Length & " byte", Satirlar(2))
+            ' The test file's frames: MPEG-1 Layer III, 128 kbit/s, 44.1 kHz, stereo.
+            Assert.Equal({"MPEG=MPEG-1 Layer 3", "Bit Hızı=128 kbit/s", "Örnekleme Hızı=44100 Hz", "Kanal Modu=Stereo"}, Satirlar.Skip(5).Take(4))
             Editor.Close()
         Finally
             Form1Kapat(Form)
