@@ -1,5 +1,5 @@
 Public Class DilDestek
-    Private YukluDiller_() As String
+    Private YukluDiller_() As String = {}
     Private DilKlasoru_ As String
     Private SecilenIndex_ As Byte
     Private TumCeviri As String
@@ -74,8 +74,9 @@ Public Class DilDestek
 
                 YukluDiller_ = IO.Directory.GetFiles(DilKlasoru_, "*.lng")
 
-                ' The lookup uses the lines already loaded by YukluDilSec, not this path.
-                tmpStr = YukluDiller_(SecilenIndex_)
+                ' The lookup uses the lines already loaded by YukluDilSec, not this path, so a
+                ' folder that no longer holds the file still gives the loaded text.
+                If SecilenIndex_ < YukluDiller_.Length Then tmpStr = YukluDiller_(SecilenIndex_)
                 Return CeviriGetir(tmpStr, Index)
             Else
                 MessageBox.Show("Dil dizini geçersiz" & vbCrLf & DilKlasoru_, "", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
@@ -115,15 +116,16 @@ Public Class DilDestek
     End Sub
     Private Function CeviriGetir(ByVal DilDosyasi As String, ByVal Index As Short) As String
         Dim yinel As Short
+        Dim Anahtar As Double
         Dim hata As Exception
         Try
 
             For yinel = 0 To CeviriSatir.Length - 1
                 ' Each line is read as "number=text". The key is compared as a number, and only
                 ' the text between the first and second "=" is returned, so "12=Open" gives
-                ' "Open". A line with a non-numeric key ends the search, and the result is
-                ' Nothing.
-                If CDbl(CeviriSatir(yinel).Split("="c)(0)) = Index Then
+                ' "Open". A line with a non-numeric key, such as a header or a blank line, is
+                ' skipped.
+                If Double.TryParse(CeviriSatir(yinel).Split("="c)(0), Anahtar) AndAlso Anahtar = Index Then
                     Return CeviriSatir(yinel).Split("="c)(1)
                 End If
             Next

@@ -107,8 +107,9 @@ Partial Public Class Form1
 
         Dil.YukluDilSec = RegistryDil
 
-        ' Turkish is the fallback when no language is selected or the registry value is empty.
-        If Dil.SeciliDil Is Nothing Or RegistryDil Is Nothing Or RegistryDil = "" Then
+        ' Turkish is the fallback when the saved language has no file to load or the registry
+        ' value is empty.
+        If Dil.SeciliDil <> RegistryDil Or RegistryDil Is Nothing Or RegistryDil = "" Then
             cmbDil.SelectedItem = "Türkçe"
             Dil.YukluDilSec = "Türkçe"
         Else

@@ -9,10 +9,17 @@ Public Class DilTests
     <Fact>
     Public Sub Ingilizce_SecilmisseFormVeEditorIngilizceAcilir()
         Dim DilDosyasi As String = Path.Combine(Application.StartupPath, "English.lng")
-        File.Copy(Path.Combine(ProgramKlasoru(), "English.lng"), DilDosyasi, True)
         SaveSetting(ProgramAdi, "DilAyarlari", "SecilenDil", "English")
         Dim Form As Form1 = Nothing
         Try
+            ' With no English.lng beside the program, the saved choice falls back to Turkish.
+            Form = Form1Ac()
+            Assert.Equal({"Türkçe"}, Form.cmbDil.Items.Cast(Of String))
+            Assert.Equal("Separator Karakterleri", Form.Label1.Text)
+            Form1Kapat(Form)
+
+            File.Copy(Path.Combine(ProgramKlasoru(), "English.lng"), DilDosyasi, True)
+            SaveSetting(ProgramAdi, "DilAyarlari", "SecilenDil", "English")
             Dim Klasor As String = GeciciKlasor()
             Mp3Yaz(Klasor, "a.mp3")
             Form = KlasorYukle(Form1Ac(), Klasor)
