@@ -47,29 +47,28 @@ Partial Public Class Form1
         ' The list is cleared above the retry label, so a retry adds to the rows already built
         ' instead of starting the list again.
         lstIsimlendirmeOnizleme.Items.Clear()
-' Retry point. After an error the loop restarts from ProgressBar1.Value, which holds the index of
-' the last finished file. For example, if file 3 fails with Value at 2, it resumes at 4.
+' Retry point. After an error the loop restarts from ProgressBar1.Value, which the Catch block sets
+' to the file after the one that failed. For example, if file 3 fails, it resumes at 4.
 Tekrar:
         Try
             For Kontrol = ProgressBar1.Value To lstDosyalar.Items.Count - 1
                 FI = New FileInfo(FBD.SelectedPath & "\" & lstDosyalar.Items(Kontrol).Text)
                 Dim DosyaIsmi As String
                 DosyaIsmi = FI.Name.ToString
-                ' The replacement runs on the full name, extension included.
+                ' This assumes a four-character extension such as ".mp3", so "song.mp3" becomes
+                ' "song". FI.Extension is added back below, so the replacement, the letter case
+                ' and the Turkish-letter removal touch the name alone.
+                DosyaIsmi = DosyaIsmi.Remove(DosyaIsmi.Length - 4, 4)
                 If txtEskiKarakter.Text <> "" And DosyaIsmi.IndexOf(txtEskiKarakter.Text) >= 0 Then DosyaIsmi = DosyaIsmi.Replace(txtEskiKarakter.Text, IIf(txtYeniKarakter.Text.Length = 0, "", txtYeniKarakter.Text))
                 DosyaIsmi = BuyukKucukHarf(DosyaIsmi)
                 If chkTRkarakterKaldir.Checked = True Then DosyaIsmi = TurkceKarakterKaldir(DosyaIsmi)
-                ' This assumes a four-character extension such as ".mp3", so "song.mp3" becomes
-                ' "song". FI.Extension is added back on the next line.
-                DosyaIsmi = DosyaIsmi.Remove(DosyaIsmi.Length - 4, 4)
                 ' Prefix "01 " and suffix "_x" turn "song.mp3" into "<folder>\01 song_x.mp3". The
                 ' file keeps its folder and its original extension.
                 DosyaIsmi = FI.DirectoryName & "\" & txtPrefix.Text & DosyaIsmi & txtSuffix.Text & FI.Extension
                 Dim itm1 As ListViewItem
                 itm1 = New ListViewItem(New String() {DosyaIsmi}, -1)
                 lstIsimlendirmeOnizleme.Items.Add(itm1)
-                ' The retry logic in the Catch block reads this value, so it must only be set
-                ' after a file has been handled.
+                ' The bar shows the last file that has been handled.
                 ProgressBar1.Value = Kontrol
             Next
             ' The bar is filled and redrawn before it is reset, so the user briefly sees that the
@@ -79,8 +78,8 @@ Tekrar:
             ProgressBar1.Value = 0
         Catch Ex As Exception
             MessageBox.Show("Error Nr: " & Err.Number & vbCrLf & Ex.Message, ProgramAdi, MessageBoxButtons.OK, MessageBoxIcon.Warning)
-            If ProgressBar1.Maximum > ProgressBar1.Value Then
-                ProgressBar1.Value += 2
+            If ProgressBar1.Maximum > Kontrol Then
+                ProgressBar1.Value = Kontrol + 1
                 GoTo Tekrar
             End If
             ProgressBar1.Value = 0
@@ -202,10 +201,10 @@ Tekrar:
                 FI = New FileInfo(FBD.SelectedPath & "\" & lstDosyalar.Items(Kontrol).Text)
                 Console.WriteLine(Kontrol)
                 DosyaIsmi = FI.Name.ToString
+                DosyaIsmi = DosyaIsmi.Remove(DosyaIsmi.Length - 4, 4)
                 If txtEskiKarakter.Text <> "" And DosyaIsmi.IndexOf(txtEskiKarakter.Text) >= 0 Then DosyaIsmi = DosyaIsmi.Replace(txtEskiKarakter.Text, IIf(txtYeniKarakter.Text.Length = 0, "", txtYeniKarakter.Text))
                 DosyaIsmi = BuyukKucukHarf(DosyaIsmi)
                 If chkTRkarakterKaldir.Checked = True Then DosyaIsmi = TurkceKarakterKaldir(DosyaIsmi)
-                DosyaIsmi = DosyaIsmi.Remove(DosyaIsmi.Length - 4, 4)
                 DosyaIsmi = FI.DirectoryName & "\" & txtPrefix.Text & DosyaIsmi & txtSuffix.Text & FI.Extension
                 ' The rename stays in the same folder. If a file with the target name already
                 ' exists, File.Move throws and the Catch block reports it.
@@ -234,9 +233,9 @@ Tekrar:
             Else
                 MessageBox.Show(Ex.Message, ProgramAdi & " - Hata Nr:" & Err.Number, MessageBoxButtons.OK, MessageBoxIcon.Warning)
             End If
-            If ProgressBar1.Maximum > ProgressBar1.Value Then
+            If ProgressBar1.Maximum > Kontrol Then
                 ' This skips past the file that failed, in the same way as the preview retry.
-                ProgressBar1.Value += 2
+                ProgressBar1.Value = Kontrol + 1
                 GoTo Tekrar
             End If
             ProgressBar1.Value = 0

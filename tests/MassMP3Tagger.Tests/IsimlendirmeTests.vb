@@ -36,6 +36,10 @@ Public Class IsimlendirmeTests
             Form.txtEskiKarakter.Text = " "
             Form.txtYeniKarakter.Text = "_"
             Assert.Equal("gül_ŞEKER.mp3", Onizleme(Form))
+            ' The replacement leaves the extension alone.
+            Form.txtYeniKarakter.Text = ""
+            Form.txtEskiKarakter.Text = "."
+            Assert.Equal("gül ŞEKER.mp3", Onizleme(Form))
         Finally
             Form1Kapat(Form)
         End Try
@@ -55,6 +59,21 @@ Public Class IsimlendirmeTests
             Assert.Equal({"01 a.mp3", "01 b.mp3"}, Form.lstDosyalar.Items.Cast(Of ListViewItem).Select(Function(I) I.Text).OrderBy(Function(D) D))
             ' The rename settings go back to their defaults.
             Assert.Equal("", Form.txtPrefix.Text)
+
+            ' The dots of the names go and the extensions stay. The first file's new name is
+            ' taken, so it is reported and each file after it is still renamed.
+            Klasor = GeciciKlasor()
+            For Each Ad As String In {"a.1.mp3", "b.2.mp3", "c.3.mp3"}
+                Mp3Yaz(Klasor, Ad)
+            Next
+            KlasorYukle(Form, Klasor)
+            Dim Ilk As String = Form.lstDosyalar.Items(0).Text
+            File.WriteAllText(Path.Combine(Klasor, Path.GetFileNameWithoutExtension(Ilk).Replace(".", "") & ".mp3"), "")
+            Form.txtEskiKarakter.Text = "."
+            Mesajlar = Diyaloglar(Sub() Tikla(Form, "picBtnIsimlendir_Click"))
+            Assert.Equal(2, Mesajlar.Count)
+            Assert.Equal(ProgramAdi & " | İsimlendirme işlemi tamamlandı...", Mesajlar(1))
+            Assert.Equal({"a1.mp3", "b2.mp3", "c3.mp3", Ilk}.OrderBy(Function(D) D), Directory.GetFiles(Klasor).Select(Function(D) Path.GetFileName(D)).OrderBy(Function(D) D))
         Finally
             Form1Kapat(Form)
         End Try
