@@ -133,8 +133,9 @@ Public Class DosyaID3Ozellikler
                 Me.PicButonlariGizleGoster(Me.Panel2, Not Me.chkID3v2Tag.Checked)
             End With
         Catch ex As Exception
-            ' Only error number 9 shows a message. Every failure, shown or not, closes the dialog.
-            If Err.Number = 9 Then MsgBox("Bu dosyada ID3 Tag hatası var. Üzerinde işlem yapılamıyor. Nedeni, ID3v2 tagının aktif ve tüm alanların tamamen boş olması." & vbNewLine & vbNewLine & "This file has ID3 error. Couldn't process on it. Caused by ID3v2 Tag which is active and all ID3v2 fields are null.", MsgBoxStyle.Exclamation)
+            ' Error number 9 shows its own message, any other error its text. Every failure closes
+            ' the dialog.
+            If Err.Number = 9 Then MsgBox("Bu dosyada ID3 Tag hatası var. Üzerinde işlem yapılamıyor. Nedeni, ID3v2 tagının aktif ve tüm alanların tamamen boş olması." & vbNewLine & vbNewLine & "This file has ID3 error. Couldn't process on it. Caused by ID3v2 Tag which is active and all ID3v2 fields are null.", MsgBoxStyle.Exclamation) Else MsgBox(ex.Message, MsgBoxStyle.Exclamation)
             Me.Close()
         End Try
     End Sub
@@ -328,12 +329,13 @@ Public Class DosyaID3Ozellikler
             End If
         End If
         For Each c As Object In Me.Panel1.Controls
-            If TypeOf c Is PictureBox Then
-                ' This toggles every picture rather than setting them all to one state. A field
-                ' that was switched off by hand is switched back on here. The event argument is
-                ' not used by PictureEnableDisable, so Nothing is accepted.
-                Me.PictureEnableDisable(c, Nothing)
+            ' Only the pictures whose field is not yet in the chosen state are switched, so a field
+            ' that was switched off by hand stays off. As in a real click, the tooltip is set
+            ' before the switch. The event argument is not used by PictureEnableDisable, so
+            ' Nothing is accepted.
+            If TypeOf c Is PictureBox AndAlso (CType(c, PictureBox).BorderStyle = BorderStyle.None) = Me.chkHepsiniEtkisizlestir1.Checked Then
                 Me.picClick(c, e)
+                Me.PictureEnableDisable(c, Nothing)
             End If
         Next
     End Sub
@@ -354,9 +356,9 @@ Public Class DosyaID3Ozellikler
             End If
         End If
         For Each c As Object In Me.Panel2.Controls
-            If TypeOf c Is PictureBox Then
-                Me.PictureEnableDisable(c, Nothing)
+            If TypeOf c Is PictureBox AndAlso (CType(c, PictureBox).BorderStyle = BorderStyle.None) = Me.chkHepsiniEtkisizlestir2.Checked Then
                 Me.picClick(c, e)
+                Me.PictureEnableDisable(c, Nothing)
             End If
         Next
     End Sub
@@ -424,8 +426,7 @@ Public Class DosyaID3Ozellikler
             ElseIf Me.chkSecili.Checked = True Then
                 UcCount = ListDosyalar.SelectedItems.Count
             Else
-                ' In single-file mode the target is SelectedItems(0) joined to the folder, not
-                ' Me.Dosya.
+                ' In single-file mode the target is Me.Dosya, the file this dialog shows.
                 UcCount = 1
             End If
 
@@ -433,7 +434,7 @@ Public Class DosyaID3Ozellikler
             Me.ProgressBar1.Maximum = UcCount
 
             For i = 0 To UcCount - 1
-                Dim DosyaAdi As String = Dizin & ListDosyalar.SelectedItems(i).Text
+                Dim DosyaAdi As String = If(Me.chkSadeceBuDosya.Checked, Me.Dosya, Dizin & ListDosyalar.SelectedItems(i).Text)
                 With Me.Mp3Dosyasi
                     .Read(DosyaAdi)
                     If Me.chkID3v2Tag.Checked = True Then
@@ -444,7 +445,7 @@ Public Class DosyaID3Ozellikler
                         If Me.txtTag2Artist.Enabled Then .ID3v23Tag.Artist = Me.txtTag2Artist.Text
                         If Me.txtTag2Album.Enabled Then .ID3v23Tag.Album = Me.txtTag2Album.Text
                         If Me.txtTag2Year.Enabled Then .ID3v23Tag.Year = Me.txtTag2Year.Text
-                        If Me.cmbTag2Genre.Enabled Then .ID3v23Tag.Genre = CType(Me.cmbTag2Genre.SelectedItem, String)
+                        If Me.cmbTag2Genre.Enabled Then .ID3v23Tag.Genre = Me.cmbTag2Genre.Text
                         ' The comment is stamped only if at least one field in this panel is still
                         ' switched on.
                         If Me.EtkisizOlmayanVarMi(Panel2) Then .ID3v23Tag.Comments = "CreatedBy:Mass Mp3 Tagger v1.0 [Freeware]"
@@ -533,6 +534,7 @@ Public Class DosyaID3Ozellikler
         ' in the list.
         Dim FormDosyaBilgisi As New frmDosyaBilgisi(Me.Dosya, Me)
         FormDosyaBilgisi.ShowDialog()
+        FormDosyaBilgisi.Dispose()
         Me.Cursor = Cursors.Default
     End Sub
 
