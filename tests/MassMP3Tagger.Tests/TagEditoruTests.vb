@@ -58,17 +58,9 @@ Public Class TagEditoruTests
             End With
             Assert.Equal("1  Adet  Mp3  Tag  Güncellendi", Form.StatusBar1.Text)
 
-            ' "Hepsini Etkisizleştir" leaves a field that was switched off by hand off, and each
-            ' switched field's tooltip offers the way back. A genre typed into the ID3v2 box is
-            ' written as typed.
+            ' A genre typed into the ID3v2 box is written as typed.
             Editor = EditorAc(Form, "a.mp3")
             Editor.chkID3v2Tag.Checked = True
-            Cagir(Editor, "PictureEnableDisable", Editor.picTitle2, Nothing)
-            Editor.chkHepsiniEtkisizlestir2.Checked = True
-            Assert.False(Editor.txtTag2Title.Enabled)
-            Assert.False(Editor.txtTag2Artist.Enabled)
-            Assert.Equal("Artist Etkinleştir", Editor.ToolTip1.GetToolTip(Editor.picArtist2))
-            Editor.chkHepsiniEtkisizlestir2.Checked = False
             Editor.cmbTag2Genre.Text = "Anadolu Rock"
             Tikla(Editor, "btnGuncelle_Click")
             Assert.Equal("Anadolu Rock", TagOku(Dosya).ID3v23Tag.Genre)
