@@ -1,5 +1,5 @@
 Imports System.IO
-Imports UltraID3Lib
+Imports HundredMilesSoftware.UltraID3Lib
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 #Region " Windows Form Designer generated code "

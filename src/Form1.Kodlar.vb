@@ -113,54 +113,51 @@ Partial Public Class Form1
             cmbDil.SelectedItem = "Türkçe"
             Dil.YukluDilSec = "Türkçe"
         Else
-            Dim CevirSTR As DilDestek = Dil
             ' Each index is bound to one control. The strings of every language must keep this
             ' order, 0 to 33.
-            Label12.Text = CevirSTR(0)
-            Label1.Text = CevirSTR(1)
-            Label24.Text = CevirSTR(2)
-            Label25.Text = CevirSTR(3)
-            Label29.Text = CevirSTR(4)
-            Label28.Text = CevirSTR(5)
-            Label4.Text = CevirSTR(6)
-            Label7.Text = CevirSTR(7)
-            Label5.Text = CevirSTR(8)
-            Label6.Text = CevirSTR(9)
-            Label13.Text = CevirSTR(10)
+            Label12.Text = Dil(0)
+            Label1.Text = Dil(1)
+            Label24.Text = Dil(2)
+            Label25.Text = Dil(3)
+            Label29.Text = Dil(4)
+            Label28.Text = Dil(5)
+            Label4.Text = Dil(6)
+            Label7.Text = Dil(7)
+            Label5.Text = Dil(8)
+            Label6.Text = Dil(9)
+            Label13.Text = Dil(10)
             chkDosyaIsimlendirme.Text = "- = {   " + Dil(11) + "   } = -"
-            chk3BolumAktif.Text = CevirSTR(12)
-            chkArtistSarkiAdiAktif.Text = CevirSTR(13)
-            chkID3v2Kopyala.Text = CevirSTR(14)
-            Label17.Text = CevirSTR(15)
-            Label19.Text = CevirSTR(16)
-            Label20.Text = CevirSTR(17)
-            Label15.Text = CevirSTR(18)
-            Label16.Text = CevirSTR(19)
-            RadioButton1.Text = CevirSTR(20)
-            rd_BasHarfler.Text = CevirSTR(21)
-            rd_BuyukHarf.Text = CevirSTR(22)
-            rd_KucukHarf.Text = CevirSTR(23)
-            Label21.Text = CevirSTR(24)
-            Label22.Text = CevirSTR(25)
-            chkTRkarakterKaldir.Text = CevirSTR(26)
-            TabPage1.Text = "[   ..::   " + CevirSTR(27) + "   ::..   ]"
-            TabPage2.Text = "[   ..::   " + CevirSTR(28) + "   ::..   ]"
-            TabPage3.Text = "[   ..::   " + CevirSTR(29) + "   ::..   ]"
-            col0.Text = CevirSTR(30)
-            colArtist.Text = CevirSTR(31)
-            colSarkiAdi.Text = CevirSTR(32)
-            colIsimOnizleme.Text = CevirSTR(33)
+            chk3BolumAktif.Text = Dil(12)
+            chkArtistSarkiAdiAktif.Text = Dil(13)
+            chkID3v2Kopyala.Text = Dil(14)
+            Label17.Text = Dil(15)
+            Label19.Text = Dil(16)
+            Label20.Text = Dil(17)
+            Label15.Text = Dil(18)
+            Label16.Text = Dil(19)
+            RadioButton1.Text = Dil(20)
+            rd_BasHarfler.Text = Dil(21)
+            rd_BuyukHarf.Text = Dil(22)
+            rd_KucukHarf.Text = Dil(23)
+            Label21.Text = Dil(24)
+            Label22.Text = Dil(25)
+            chkTRkarakterKaldir.Text = Dil(26)
+            TabPage1.Text = "[   ..::   " + Dil(27) + "   ::..   ]"
+            TabPage2.Text = "[   ..::   " + Dil(28) + "   ::..   ]"
+            TabPage3.Text = "[   ..::   " + Dil(29) + "   ::..   ]"
+            col0.Text = Dil(30)
+            colArtist.Text = Dil(31)
+            colSarkiAdi.Text = Dil(32)
+            colIsimOnizleme.Text = Dil(33)
 
             ' These match the MouseLeave images of the non-Turkish buttons, and the two must be
             ' kept in step.
-            If CevirSTR.SeciliDil <> "Türkçe" Then
+            If Dil.SeciliDil <> "Türkçe" Then
                 picBtnBasla.Image = ImageList1.Images(9)
                 picBtnDizinSec.Image = ImageList1.Images(12)
                 picBtnIsimlendir.Image = ImageList1.Images(15)
                 picHakkinda.Image = New Bitmap(Me.GetType, "about.png")
             End If
-
-            CevirSTR = Nothing
 
 
         End If
@@ -229,10 +226,10 @@ Partial Public Class Form1
     Private Sub DosyalariListeyeYukle()
         lstDosyalar.Items.Clear()
         Dim str As String
-        Dim objDir As FileInfo
+        Dim objDosya As FileInfo
         For Each str In Directory.GetFiles(FBD.SelectedPath, "*.mp3")
-            objDir = New FileInfo(str)
-            Dim itmX As New ListViewItem(New String() {objDir.Name}, -1)
+            objDosya = New FileInfo(str)
+            Dim itmX As New ListViewItem(New String() {objDosya.Name}, -1)
             lstDosyalar.Items.Add(itmX)
         Next
         BaslaEnableDisable()
@@ -338,7 +335,6 @@ Partial Public Class Form1
 
     Private Sub TAG_OnIzle()
         Dim DosyaSayisi As Integer = lstDosyalar.Items.Count
-        Dim byt As Byte
         Try
             If lstDosyalar.Items.Count > 0 Then
 
@@ -371,8 +367,6 @@ Partial Public Class Form1
                     ' drops the file from the preview. The preview count can therefore be lower
                     ' than the file count.
                     If SeperatorLocation > 0 Then
-                        Artist = ""
-                        SarkiAdi = ""
                         Artist = lstDosyalar.Items.Item(i).Text.Substring(0, SeperatorLocation)
                         SarkiAdi = lstDosyalar.Items.Item(i).Text.Substring(SeperatorLocation + Seperator.Length)
                         ' The last 4 characters are taken to be the ".mp3" extension, so names are
@@ -520,7 +514,7 @@ Partial Public Class Form1
         Dim FullPathNames() As String = e.Data.GetData(DataFormats.FileDrop)
         If FullPathNames.Length > 0 Then
             Dim str As String
-            Dim objDir As FileInfo
+            Dim objDosya As FileInfo
             If KlasorMu(e) Then
                 ' When several folders are dropped, only the first one is loaded.
                 FBD.SelectedPath = FullPathNames(0)
@@ -528,16 +522,16 @@ Partial Public Class Form1
                 ' whatever their extension.
                 FullPathNames = Directory.GetFiles(FBD.SelectedPath, "*.mp3")
             Else
-                objDir = New FileInfo(FullPathNames(0))
+                objDosya = New FileInfo(FullPathNames(0))
                 ' The folder of the first dropped file becomes the base for every path built in
                 ' the preview.
-                FBD.SelectedPath = objDir.DirectoryName
+                FBD.SelectedPath = objDosya.DirectoryName
             End If
             ' A drop replaces the list; it does not add to it.
             lstDosyalar.Items.Clear()
             For Each str In FullPathNames
-                objDir = New FileInfo(str)
-                Dim itmX As New ListViewItem(New String() {objDir.Name}, -1)
+                objDosya = New FileInfo(str)
+                Dim itmX As New ListViewItem(New String() {objDosya.Name}, -1)
                 lstDosyalar.Items.Add(itmX)
             Next
             If Dil.SeciliDil = "Türkçe" Then
