@@ -10,7 +10,7 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub txtPrefix_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtPrefix.TextChanged, txtSuffix.TextChanged, txtEskiKarakter.TextChanged, txtYeniKarakter.TextChanged, chkTRkarakterKaldir.CheckedChanged, RadioButton1.CheckedChanged, rd_BasHarfler.CheckedChanged, rd_BuyukHarf.CheckedChanged, rd_KucukHarf.CheckedChanged
         Dim FI As FileInfo
-        Dim KarakterUygunMu As Boolean
+        Dim KarakterGecersizMi As Boolean
         If TabControl1.SelectedIndex <> 2 Then Exit Sub
         If lstDosyalar.Items.Count = 0 Then Exit Sub
         ' All controls at their defaults means no rename is set up, so the existing preview is
@@ -21,22 +21,22 @@ Partial Public Class Form1
         ' Old and new text are checked together because either one could put a character into the
         ' new name that Windows does not allow in file names.
         KarakterKontrol = txtEskiKarakter.Text + txtYeniKarakter.Text
-        KarakterUygunMu = False
-        Dim C1 As Char = CChar(Chr(34)) 'Çift tırnak işareti
-        If KarakterKontrol.IndexOf("/") >= 0 Then KarakterUygunMu = True
-        If KarakterKontrol.IndexOf("\") >= 0 Then KarakterUygunMu = True
-        If KarakterKontrol.IndexOf(":") >= 0 Then KarakterUygunMu = True
-        If KarakterKontrol.IndexOf("*") >= 0 Then KarakterUygunMu = True
-        If KarakterKontrol.IndexOf("?") >= 0 Then KarakterUygunMu = True
-        If KarakterKontrol.IndexOf(C1) >= 0 Then KarakterUygunMu = True
-        If KarakterKontrol.IndexOf("<") >= 0 Then KarakterUygunMu = True
-        If KarakterKontrol.IndexOf(">") >= 0 Then KarakterUygunMu = True
-        If KarakterKontrol.IndexOf("|") >= 0 Then KarakterUygunMu = True
-        If KarakterUygunMu = True Then
+        KarakterGecersizMi = False
+        Dim CiftTirnak As Char = ControlChars.Quote
+        If KarakterKontrol.IndexOf("/") >= 0 Then KarakterGecersizMi = True
+        If KarakterKontrol.IndexOf("\") >= 0 Then KarakterGecersizMi = True
+        If KarakterKontrol.IndexOf(":") >= 0 Then KarakterGecersizMi = True
+        If KarakterKontrol.IndexOf("*") >= 0 Then KarakterGecersizMi = True
+        If KarakterKontrol.IndexOf("?") >= 0 Then KarakterGecersizMi = True
+        If KarakterKontrol.IndexOf(CiftTirnak) >= 0 Then KarakterGecersizMi = True
+        If KarakterKontrol.IndexOf("<") >= 0 Then KarakterGecersizMi = True
+        If KarakterKontrol.IndexOf(">") >= 0 Then KarakterGecersizMi = True
+        If KarakterKontrol.IndexOf("|") >= 0 Then KarakterGecersizMi = True
+        If KarakterGecersizMi = True Then
             If Dil.SeciliDil = "Türkçe" Then
-                MessageBox.Show("KARAKTER DEĞİŞTİRME HATASI" & vbCrLf & "Geçersiz karakter girişi. Dosya isminde /\:*?<>|" & C1 & " karakterleri kullanılamaz!", ProgramAdi, MessageBoxButtons.OK, MessageBoxIcon.Error)
+                MessageBox.Show("KARAKTER DEĞİŞTİRME HATASI" & vbCrLf & "Geçersiz karakter girişi. Dosya isminde /\:*?<>|" & CiftTirnak & " karakterleri kullanılamaz!", ProgramAdi, MessageBoxButtons.OK, MessageBoxIcon.Error)
             ElseIf Dil.SeciliDil = "English" Then
-                MessageBox.Show("CHARACTER REPLACEMENT ERROR" & vbCrLf & "A filename cannot contain any of the following characters /\:*?<>|" & C1, ProgramAdi, MessageBoxButtons.OK, MessageBoxIcon.Error)
+                MessageBox.Show("CHARACTER REPLACEMENT ERROR" & vbCrLf & "A filename cannot contain any of the following characters /\:*?<>|" & CiftTirnak, ProgramAdi, MessageBoxButtons.OK, MessageBoxIcon.Error)
             End If
             Exit Sub
         End If
@@ -54,12 +54,12 @@ Tekrar:
             For Kontrol = ProgressBar1.Value To lstDosyalar.Items.Count - 1
                 FI = New FileInfo(FBD.SelectedPath & "\" & lstDosyalar.Items(Kontrol).Text)
                 Dim DosyaIsmi As String
-                DosyaIsmi = FI.Name.ToString
+                DosyaIsmi = FI.Name
                 ' This assumes a four-character extension such as ".mp3", so "song.mp3" becomes
                 ' "song". FI.Extension is added back below, so the replacement, the letter case
                 ' and the Turkish-letter removal touch the name alone.
                 DosyaIsmi = DosyaIsmi.Remove(DosyaIsmi.Length - 4, 4)
-                If txtEskiKarakter.Text <> "" And DosyaIsmi.IndexOf(txtEskiKarakter.Text) >= 0 Then DosyaIsmi = DosyaIsmi.Replace(txtEskiKarakter.Text, IIf(txtYeniKarakter.Text.Length = 0, "", txtYeniKarakter.Text))
+                If txtEskiKarakter.Text <> "" And DosyaIsmi.IndexOf(txtEskiKarakter.Text) >= 0 Then DosyaIsmi = DosyaIsmi.Replace(txtEskiKarakter.Text, txtYeniKarakter.Text)
                 DosyaIsmi = BuyukKucukHarf(DosyaIsmi)
                 If chkTRkarakterKaldir.Checked = True Then DosyaIsmi = TurkceKarakterKaldir(DosyaIsmi)
                 ' Prefix "01 " and suffix "_x" turn "song.mp3" into "<folder>\01 song_x.mp3". The
@@ -125,11 +125,11 @@ Tekrar:
     ''' GetManifestResourceStream returns Nothing when no resource matches that name.
     ''' </summary>
     Private Function EmbeddedImage(ByVal ResimAdi As String) As System.Drawing.Bitmap
-        Dim S As String
-        S = Me.GetType.Namespace & "." & ResimAdi
+        Dim KaynakAdi As String
+        KaynakAdi = Me.GetType.Namespace & "." & ResimAdi
         Dim okunanAssembly As System.Reflection.Assembly
         okunanAssembly = System.Reflection.Assembly.LoadFrom(Application.ExecutablePath)
-        Dim imageStream As System.IO.Stream = okunanAssembly.GetManifestResourceStream(S)
+        Dim imageStream As System.IO.Stream = okunanAssembly.GetManifestResourceStream(KaynakAdi)
         ' The stream is left open because a GDI+ image made from a stream needs that stream for
         ' the image's whole lifetime.
         Return CType(Image.FromStream(imageStream), Bitmap)
@@ -148,7 +148,7 @@ Tekrar:
     ''' </summary>
     Private Sub picBtnIsimlendir_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles picBtnIsimlendir.Click
         Dim FI As FileInfo
-        Dim KarakterUygunMu As Boolean
+        Dim KarakterGecersizMi As Boolean
         Dim Kontrol As Integer
         Dim DosyaIsmi As String
         If lstDosyalar.Items.Count = 0 Then
@@ -170,22 +170,22 @@ Tekrar:
         End If
         Dim KarakterKontrol As String
         KarakterKontrol = txtEskiKarakter.Text + txtYeniKarakter.Text
-        KarakterUygunMu = False
-        Dim C1 As Char = CChar(Chr(34)) 'Çift tırnak işareti
-        If KarakterKontrol.IndexOf("/") >= 0 Then KarakterUygunMu = True
-        If KarakterKontrol.IndexOf("\") >= 0 Then KarakterUygunMu = True
-        If KarakterKontrol.IndexOf(":") >= 0 Then KarakterUygunMu = True
-        If KarakterKontrol.IndexOf("*") >= 0 Then KarakterUygunMu = True
-        If KarakterKontrol.IndexOf("?") >= 0 Then KarakterUygunMu = True
-        If KarakterKontrol.IndexOf(C1) >= 0 Then KarakterUygunMu = True
-        If KarakterKontrol.IndexOf("<") >= 0 Then KarakterUygunMu = True
-        If KarakterKontrol.IndexOf(">") >= 0 Then KarakterUygunMu = True
-        If KarakterKontrol.IndexOf("|") >= 0 Then KarakterUygunMu = True
-        If KarakterUygunMu = True Then
+        KarakterGecersizMi = False
+        Dim CiftTirnak As Char = ControlChars.Quote
+        If KarakterKontrol.IndexOf("/") >= 0 Then KarakterGecersizMi = True
+        If KarakterKontrol.IndexOf("\") >= 0 Then KarakterGecersizMi = True
+        If KarakterKontrol.IndexOf(":") >= 0 Then KarakterGecersizMi = True
+        If KarakterKontrol.IndexOf("*") >= 0 Then KarakterGecersizMi = True
+        If KarakterKontrol.IndexOf("?") >= 0 Then KarakterGecersizMi = True
+        If KarakterKontrol.IndexOf(CiftTirnak) >= 0 Then KarakterGecersizMi = True
+        If KarakterKontrol.IndexOf("<") >= 0 Then KarakterGecersizMi = True
+        If KarakterKontrol.IndexOf(">") >= 0 Then KarakterGecersizMi = True
+        If KarakterKontrol.IndexOf("|") >= 0 Then KarakterGecersizMi = True
+        If KarakterGecersizMi = True Then
             If Dil.SeciliDil = "Türkçe" Then
-                MessageBox.Show("KARAKTER DEĞİŞTİRME HATASI" & vbCrLf & "Geçersiz karakter girişi. Dosya isminde /\:*?<>|" & C1 & " karakterleri kullanılamaz!", ProgramAdi, MessageBoxButtons.OK, MessageBoxIcon.Error)
+                MessageBox.Show("KARAKTER DEĞİŞTİRME HATASI" & vbCrLf & "Geçersiz karakter girişi. Dosya isminde /\:*?<>|" & CiftTirnak & " karakterleri kullanılamaz!", ProgramAdi, MessageBoxButtons.OK, MessageBoxIcon.Error)
             ElseIf Dil.SeciliDil = "English" Then
-                MessageBox.Show("CHARACTER REPLACEMENT ERROR" & vbCrLf & "A filename cannot contain any of the following characters /\:*?<>|" & C1, ProgramAdi, MessageBoxButtons.OK, MessageBoxIcon.Error)
+                MessageBox.Show("CHARACTER REPLACEMENT ERROR" & vbCrLf & "A filename cannot contain any of the following characters /\:*?<>|" & CiftTirnak, ProgramAdi, MessageBoxButtons.OK, MessageBoxIcon.Error)
             End If
             Exit Sub
         End If
@@ -200,9 +200,9 @@ Tekrar:
             For Kontrol = ProgressBar1.Value To lstDosyalar.Items.Count - 1
                 FI = New FileInfo(FBD.SelectedPath & "\" & lstDosyalar.Items(Kontrol).Text)
                 Console.WriteLine(Kontrol)
-                DosyaIsmi = FI.Name.ToString
+                DosyaIsmi = FI.Name
                 DosyaIsmi = DosyaIsmi.Remove(DosyaIsmi.Length - 4, 4)
-                If txtEskiKarakter.Text <> "" And DosyaIsmi.IndexOf(txtEskiKarakter.Text) >= 0 Then DosyaIsmi = DosyaIsmi.Replace(txtEskiKarakter.Text, IIf(txtYeniKarakter.Text.Length = 0, "", txtYeniKarakter.Text))
+                If txtEskiKarakter.Text <> "" And DosyaIsmi.IndexOf(txtEskiKarakter.Text) >= 0 Then DosyaIsmi = DosyaIsmi.Replace(txtEskiKarakter.Text, txtYeniKarakter.Text)
                 DosyaIsmi = BuyukKucukHarf(DosyaIsmi)
                 If chkTRkarakterKaldir.Checked = True Then DosyaIsmi = TurkceKarakterKaldir(DosyaIsmi)
                 DosyaIsmi = FI.DirectoryName & "\" & txtPrefix.Text & DosyaIsmi & txtSuffix.Text & FI.Extension
@@ -358,13 +358,13 @@ Tekrar:
         If e.Button = Windows.Forms.MouseButtons.Right Then
             If lstDosyalar.SelectedItems.Count = 0 Then Exit Sub
             Cursor = Cursors.WaitCursor
-            Dim D1 As DosyaID3Ozellikler
+            Dim frm As DosyaID3Ozellikler
             ' Opens the ID3 dialog for the first selected file only.
-            D1 = New DosyaID3Ozellikler(FBD.SelectedPath & "\" & lstDosyalar.SelectedItems(0).Text, Me)
+            frm = New DosyaID3Ozellikler(FBD.SelectedPath & "\" & lstDosyalar.SelectedItems(0).Text, Me)
             ' The flag is True only while the modal dialog is open. ShowDialog blocks until the
             ' dialog closes.
             DosyaOzellikleriAcikMi = True
-            D1.ShowDialog()
+            frm.ShowDialog()
             Cursor = Cursors.Default
             DosyaOzellikleriAcikMi = False
 
