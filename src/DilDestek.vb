@@ -47,12 +47,12 @@ Public Class DilDestek
             Dim x As Short
 
             For x = 0 To YukluDiller_.Length - 1
-                bi = New IO.FileInfo(YukluDiller_(CInt(x)))
+                bi = New IO.FileInfo(YukluDiller_(x))
                 ' This is an exact, case-sensitive match against the file name.
                 If bi.Name = Value & ".lng" Then
                     ' The index is kept as a Byte, so only the first 256 files can be selected.
                     SecilenIndex_ = CByte(x)
-                    DilDosyasiniOku(YukluDiller_(CInt(x)))
+                    DilDosyasiniOku(YukluDiller_(x))
                     SeciliDil_ = Value
                 End If
             Next
@@ -68,7 +68,7 @@ Public Class DilDestek
     <System.ComponentModel.Description("Çeviri kelimesi seç")> _
     Default Public ReadOnly Property GetDil(ByVal Index As Short) As String
         Get
-            Dim tmpStr As String
+            Dim DilDosyasi As String
 
             If IO.Directory.Exists(DilKlasoru_) Then
 
@@ -76,8 +76,8 @@ Public Class DilDestek
 
                 ' The lookup uses the lines already loaded by YukluDilSec, not this path, so a
                 ' folder that no longer holds the file still gives the loaded text.
-                If SecilenIndex_ < YukluDiller_.Length Then tmpStr = YukluDiller_(SecilenIndex_)
-                Return CeviriGetir(tmpStr, Index)
+                If SecilenIndex_ < YukluDiller_.Length Then DilDosyasi = YukluDiller_(SecilenIndex_)
+                Return CeviriGetir(DilDosyasi, Index)
             Else
                 MessageBox.Show("Dil dizini geçersiz" & vbCrLf & DilKlasoru_, "", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             End If

@@ -413,7 +413,7 @@ Public Class DosyaID3Ozellikler
             Me.ProgressBar1.Value = 0
             Me.ProgressBar1.Minimum = 0
             Me.lblStatus.Visible = False
-            Dim UcCount As Integer
+            Dim DosyaSayisi As Integer
             Dim i As Integer
 
             If Me.chkTumListe.Checked = True Then
@@ -422,18 +422,18 @@ Public Class DosyaID3Ozellikler
                     ' index i follow the list order.
                     ListDosyalar.Items(i).Selected = True
                 Next
-                UcCount = ListDosyalar.Items.Count
+                DosyaSayisi = ListDosyalar.Items.Count
             ElseIf Me.chkSecili.Checked = True Then
-                UcCount = ListDosyalar.SelectedItems.Count
+                DosyaSayisi = ListDosyalar.SelectedItems.Count
             Else
                 ' In single-file mode the target is Me.Dosya, the file this dialog shows.
-                UcCount = 1
+                DosyaSayisi = 1
             End If
 
             ' The bar advances one step per file. For example, 5 files give values 1 to 5.
-            Me.ProgressBar1.Maximum = UcCount
+            Me.ProgressBar1.Maximum = DosyaSayisi
 
-            For i = 0 To UcCount - 1
+            For i = 0 To DosyaSayisi - 1
                 Dim DosyaAdi As String = If(Me.chkSadeceBuDosya.Checked, Me.Dosya, Dizin & ListDosyalar.SelectedItems(i).Text)
                 With Me.Mp3Dosyasi
                     .Read(DosyaAdi)
